@@ -30,8 +30,8 @@ Public Class Form1
         povel_2b(2) = 254
 
         ' The address comes from the hexadecimal NumericUpDown11, whose range of 0 to 255 always
-        ' fits in a Byte. Only bajts reads it again later, in Nastavuj. vfo_a, vfo_b and povel_2b
-        ' keep this value from load time.
+        ' fits in a Byte. Nastavuj reads it again for bajts, and Nastav_com for vfo_a, vfo_b and
+        ' povel_2b.
         bajts(3) = NumericUpDown11.Value
         vfo_a(3) = NumericUpDown11.Value
         vfo_b(3) = NumericUpDown11.Value
@@ -123,6 +123,9 @@ Public Class Form1
         ' a baud rate of zero or less.
         bau = TextBox4.Text
         SerialPort1.BaudRate = bau
+        vfo_a(3) = NumericUpDown11.Value
+        vfo_b(3) = NumericUpDown11.Value
+        povel_2b(3) = NumericUpDown11.Value
     End Sub
 
     Private Sub Posli_bajty()
