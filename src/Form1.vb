@@ -30,8 +30,8 @@ Public Class Form1
         povel_2b(2) = 254
 
         ' The address comes from the hexadecimal NumericUpDown11, whose range of 0 to 255 always
-        ' fits in a Byte. Nastavuj reads it again for bajts, and Nastav_com for vfo_a, vfo_b and
-        ' povel_2b.
+        ' fits in a Byte. Nastavuj reads it again for bajts, and NumericUpDown11_ValueChanged copies
+        ' each new value into vfo_a, vfo_b and povel_2b.
         bajts(3) = NumericUpDown11.Value
         vfo_a(3) = NumericUpDown11.Value
         vfo_b(3) = NumericUpDown11.Value
@@ -123,6 +123,9 @@ Public Class Form1
         ' a baud rate of zero or less.
         bau = TextBox4.Text
         SerialPort1.BaudRate = bau
+    End Sub
+
+    Private Sub NumericUpDown11_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown11.ValueChanged
         vfo_a(3) = NumericUpDown11.Value
         vfo_b(3) = NumericUpDown11.Value
         povel_2b(3) = NumericUpDown11.Value
