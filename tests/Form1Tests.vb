@@ -214,23 +214,15 @@ Public Class Form1Tests
     End Sub
 
     <Test> Public Sub ChangedAddressReachesEveryFrame()
+        ApplySettings()
         form.Button4.PerformClick()
         form.NumericUpDown11.Value = &H4E
-        form.Button4.PerformClick()
         Click("VFOBToolStripMenuItem")
         Click("VFOAToolStripMenuItem")
         Click("USBToolStripMenuItem")
         Assert.AreEqual("USB:  254,  78,  224,  6,  1", form.TextBox1.Text)
         form.Button2.PerformClick()
         Assert.AreEqual(Frames("07 01 FD|07 00 FD|06 01 FD FD 00 00 00|05 00 50 57 45 01 FD").Replace("58", "4E"), Written())
-    End Sub
-
-    <Test> Public Sub AddressChangedWhileThePanelIsOpenReachesTheNextCommand()
-        ApplySettings()
-        form.Button4.PerformClick()
-        form.NumericUpDown11.Value = &H4E
-        Click("FMToolStripMenuItem")
-        Assert.AreEqual(Frames("06 05 FD FD 00 00 00").Replace("58", "4E"), Written())
     End Sub
 
     <Test> Public Sub PortThatDoesNotExistThrows()
