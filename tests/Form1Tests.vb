@@ -74,12 +74,6 @@ Public Class Form1Tests
         Next
     End Sub
 
-    Private Sub AssertMenuItemSends(menuItem As String, body As String)
-        ApplySettings()
-        Click(menuItem)
-        Assert.AreEqual(Header & body, Written())
-    End Sub
-
     <Test> Public Sub StartShowsThePortInUse()
         Assert.AreEqual("COM11", form.Label2.Text)
     End Sub
@@ -126,20 +120,12 @@ Public Class Form1Tests
     <TestCase("ABToolStripMenuItem", "07 A0 FD")>
     <TestCase("SplitONToolStripMenuItem", "0F 01 FD FD 00 00 00")>
     <TestCase("SplitOFFToolStripMenuItem", "0F 00 FD FD 00 00 00")>
-    Public Sub VfoMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
-    End Sub
-
     <TestCase("USBToolStripMenuItem", "06 01 FD FD 00 00 00")>
     <TestCase("LSBToolStripMenuItem", "06 00 FD FD 00 00 00")>
     <TestCase("FMToolStripMenuItem", "06 05 FD FD 00 00 00")>
     <TestCase("WFMToolStripMenuItem", "06 06 FD FD 00 00 00")>
     <TestCase("AMToolStripMenuItem", "06 02 FD FD 00 00 00")>
     <TestCase("RTTYToolStripMenuItem", "06 04 FD FD 00 00 00")>
-    Public Sub ModeMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
-    End Sub
-
     <TestCase("HzToolStripMenuItem", "10 00 FD FD 00 00 00")>
     <TestCase("HzToolStripMenuItem1", "10 01 FD FD 00 00 00")>
     <TestCase("KHzToolStripMenuItem", "10 02 FD FD 00 00 00")>
@@ -149,35 +135,21 @@ Public Class Form1Tests
     <TestCase("KHzToolStripMenuItem4", "10 06 FD FD 00 00 00")>
     <TestCase("KHzToolStripMenuItem5", "10 08 FD FD 00 00 00")>
     <TestCase("KHzToolStripMenuItem6", "10 09 FD FD 00 00 00")>
-    Public Sub StepMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
-    End Sub
-
     <TestCase("ONToolStripMenuItem", "16 02 01 FD 00 00 00")>
     <TestCase("OFFToolStripMenuItem", "16 02 00 FD 00 00 00")>
     <TestCase("ATTONToolStripMenuItem", "11 20 FD FD 00 00 00")>
     <TestCase("ATTOFFToolStripMenuItem", "11 00 FD FD 00 00 00")>
-    Public Sub PreAmpMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
-    End Sub
-
     <TestCase("CTCSSONToolStripMenuItem", "16 42 01 FD 00 00 00")>
     <TestCase("TOFFToolStripMenuItem", "16 42 00 FD 00 00 00")>
-    Public Sub ToneMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
-    End Sub
-
     <TestCase("DUPToolStripMenuItem1", "0F 11 FD FD 00 00 00")>
     <TestCase("DUPToolStripMenuItem2", "0F 12 FD FD 00 00 00")>
     <TestCase("DUPOFFToolStripMenuItem", "0F 10 FD FD 00 00 00")>
-    Public Sub DupMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
-    End Sub
-
     <TestCase("CompONNToolStripMenuItem", "16 44 01 FD 00 00 00")>
     <TestCase("CompOFFToolStripMenuItem", "16 44 00 FD 00 00 00")>
-    Public Sub CompMenu(menuItem As String, body As String)
-        AssertMenuItemSends(menuItem, body)
+    Public Sub MenuItemSendsItsFrame(menuItem As String, body As String)
+        ApplySettings()
+        Click(menuItem)
+        Assert.AreEqual(Header & body, Written())
     End Sub
 
     ' Together with FreqEnterSendsTheDigits, every digit 0 to 9 is packed into an upper half.
